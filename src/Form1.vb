@@ -12,10 +12,7 @@ Public Class Form1
         mode = 1
     End Sub
 
-    ''' <summary>
-    ''' Handles MouseMove, not MouseEnter, like every wall handler.
-    ''' </summary>
-    Private Sub Button2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseMove
+    Private Sub Button2_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseMove
         If mode = 1 Then
             MsgBox("You Win!!!!")
             mode = 0
@@ -26,70 +23,70 @@ Public Class Form1
         MsgBox("Click ""Start"" to start. Roll over ""End"" to win. Don't hit the white wall.")
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.MouseMove
+    Private Sub Button12_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.MouseMove
+    Private Sub Button11_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.MouseMove
+    Private Sub Button10_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.MouseMove
+    Private Sub Button9_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.MouseMove
+    Private Sub Button8_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.MouseMove
+    Private Sub Button7_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.MouseMove
+    Private Sub Button6_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.MouseMove
+    Private Sub Button5_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.MouseMove
+    Private Sub Button3_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.MouseMove
+    Private Sub Button4_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
@@ -97,7 +94,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.MouseMove, Button13.MouseMove
+    Private Sub Button13_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.MouseMove, Button13.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
