@@ -94,7 +94,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button13_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.MouseMove, Button13.MouseMove
+    Private Sub Button13_MouseMove(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.MouseMove
         If mode = 1 Then
             MsgBox("You Lose.")
             mode = 0
