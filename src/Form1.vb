@@ -7,7 +7,7 @@ Public Class Form1
     ''' <summary>
     ''' Direction of Button13: 0 grows it, 1 shrinks it.
     ''' </summary>
-    Dim modex As Integer = 0
+    Dim direction As Integer = 0
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         mode = 1
     End Sub
@@ -106,17 +106,17 @@ Public Class Form1
     ''' down, about 0.86 s.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        If modex = 0 Then
+        If direction = 0 Then
             Button13.Height = Button13.Height + 1
-        ElseIf modex = 1 Then
+        ElseIf direction = 1 Then
             Button13.Height = Button13.Height - 1
         End If
         ' Height starts at 10 and moves by exactly 1, so it lands on 53 and 10. A start height
-        ' outside 10..53, or a step other than 1, would never flip modex.
+        ' outside 10..53, or a step other than 1, would never flip direction.
         If Button13.Height = 53 Then
-            modex = 1
+            direction = 1
         ElseIf Button13.Height = 10 Then
-            modex = 0
+            direction = 0
 
         End If
 
